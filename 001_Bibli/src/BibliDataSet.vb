@@ -1,0 +1,2 @@
+Partial Class BibliDataSet
+End Class

@@ -1,0 +1,70 @@
+Imports System.Data.OleDb
+Public Class Cadastro_Leitor
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btCadastrar.Click
+
+        selesaoLeitor = "insert into cadastro_Leitor (nomeLeitor, " & _
+                               "enderecoLeitor, numeroLeitor, BairroLeitor, cepLeitor, cidadeLeitor, " & _
+                               "estadoLeitor, rgLeitor, " & _
+                               "telefoneLeitor, obsLeitor) " & _
+                               "values (@nomeLeitor, @enderecoLeitor, @numeroLeitor, " & _
+                                       "@BairroLeitor, @cepLeitor, @cidadeLeitor, @estadoLeitor, " & _
+                                       "@rgLeitor, @telefoneLeitor, @obsLeitor)"
+
+
+        Dim insertCom As OleDbCommand = New OleDbCommand(selesaoLeitor, dbcon)
+
+        ' OleDb binds parameters by position, not by name, so these ten calls must stay in the
+        ' same order as the values list in the insert above.
+        insertCom.Parameters.AddWithValue("@nomeCliente", txtNome.Text)
+        insertCom.Parameters.AddWithValue("@enderecoCliente", txtEnd.Text)
+        insertCom.Parameters.AddWithValue("@numeroCliente", txtNumero.Text)
+        insertCom.Parameters.AddWithValue("@bairroCliente", txtBairro.Text)
+        insertCom.Parameters.AddWithValue("@cepCliente", txtCEP.Text)
+        insertCom.Parameters.AddWithValue("@cidadeCliente", txtCidade.Text)
+        insertCom.Parameters.AddWithValue("@estadoCliente", ComboEstado.Text)
+        insertCom.Parameters.AddWithValue("@rgCliente", txtRG.Text)
+        insertCom.Parameters.AddWithValue("@telefoneCliente", txtTelefone.Text)
+        insertCom.Parameters.AddWithValue("@obsCliente", RichTextBoxObservasao.Text)
+
+        Try
+            dbcon.Open()
+            insertCom.ExecuteNonQuery()
+            dbcon.Close()
+            MessageBox.Show("Cadastrado com sucesso")
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Não foi possivel cadastra - lo")
+            ' Closing here lets a later click open the connection again, since Open on an already
+            ' open connection throws.
+            dbcon.Close()
+        End Try
+
+        ' Runs after both success and failure, so the fields below are also cleared when the
+        ' insert fails.
+        Procurar_Leitor.DataGridViewLeitor.Rows.Clear() 'limpar grid
+        atualizarLeitor()
+
+        ' ComboEstado is not cleared, so the chosen state carries over to the next entry.
+        txtNome.Clear()
+        txtEnd.Clear()
+        txtNumero.Clear()
+        txtBairro.Clear()
+        txtCEP.Clear()
+        txtCidade.Clear()
+        txtRG.Clear()
+        txtTelefone.Clear()
+        RichTextBoxObservasao.Clear()
+    End Sub
+
+    Private Sub Cadastro_Leitor_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+    End Sub
+
+    Private Sub btProximo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btLeitores.Click
+        Procurar_Leitor.Show()
+    End Sub
+
+    Private Sub btExcluir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+    End Sub
+End Class
