@@ -119,7 +119,7 @@ Public Class ProcurarLivro
 
                 ' Values fill the grid columns by position, so their order must follow the column
                 ' order set in the designer.
-                DataGridViewLivro.Rows.Add(dr("codLivro"), dr("tituloLivro"), dr("autorLivro"), dr("generoLivro"), dr("volumeLivro"), dr("exemplarLivro"))
+                DataGridViewLivro.Rows.Add(dr("codLivro"), dr("tituloLivro"), dr("generoLivro"), dr("autorLivro"), dr("exemplarLivro"), dr("volumeLivro"))
 
 
             End While

@@ -32,7 +32,7 @@ Public Class Procurar_Usuarios
 
             MessageBox.Show("Exclusão ok")
             DataGridViewUsuarios.Rows.Clear()
-            atualizarLivro()
+            atualizarUsuario()
 
         Catch ex As Exception
 
