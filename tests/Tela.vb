@@ -22,6 +22,9 @@ Module Tela
         Dim falha As Exception = Nothing
         Dim t As New Thread(Sub()
                                 Try
+                                    ' Gives the thread its message queue first, as the program's own thread has one
+                                    ' when Principal enables Timer1; Mono starts no timer on a thread without one.
+                                    Application.DoEvents()
                                     teste()
                                 Catch ex As Exception
                                     falha = ex
