@@ -49,8 +49,12 @@ Namespace Global.System.Data.OleDb
 
         ' The n-th "?" or "@name" of the SQL takes the n-th value added.
         Private Function ToSqlite() As SqliteCommand
-            Dim n As Integer = -1
-            Dim command As New SqliteCommand(Regex.Replace(sql, "\?|@\w+", Function(m) "@p" & Threading.Interlocked.Increment(n)), connection.Sqlite)
+            Dim n As Integer = 0
+            Dim text As String = Regex.Replace(sql, "\?|@\w+", Function(m)
+                                                                 n += 1
+                                                                 Return "@p" & (n - 1)
+                                                             End Function)
+            Dim command As New SqliteCommand(text, connection.Sqlite)
             For i As Integer = 0 To Parameters.Values.Count - 1
                 command.Parameters.AddWithValue("@p" & i, Parameters.Values(i))
             Next
