@@ -94,7 +94,7 @@ Namespace Global.System.Data.OleDb
             Return reader.Read()
         End Function
 
-        Public Sub Close()
+        Friend Sub Close()
             reader.Close()
         End Sub
     End Class
