@@ -11,31 +11,28 @@ Module Conexao
 
     'Limpa o grid de cada tela de procura e o preenche com todos os registros da tabela
     Public Sub atualizarLeitor()
-        Procurar_Leitor.DataGridViewLeitor.Rows.Clear()
-        dbcon.Open()
-        dr = New OleDbCommand("select * from cadastro_leitor", dbcon).ExecuteReader()
-        While dr.Read()
-            Procurar_Leitor.DataGridViewLeitor.Rows.Add(dr("rgLeitor"), dr("nomeLeitor"), dr("enderecoLeitor"), dr("telefoneLeitor"))
-        End While
-        dbcon.Close()
+        preencher(Procurar_Leitor.DataGridViewLeitor, "cadastro_leitor", "rgLeitor", "nomeLeitor", "enderecoLeitor", "telefoneLeitor")
     End Sub
 
     Public Sub atualizarLivro()
-        ProcurarLivro.DataGridViewLivro.Rows.Clear()
-        dbcon.Open()
-        dr = New OleDbCommand("select * from cadastro_livro", dbcon).ExecuteReader()
-        While dr.Read()
-            ProcurarLivro.DataGridViewLivro.Rows.Add(dr("codLivro"), dr("tituloLivro"), dr("generoLivro"), dr("autorLivro"), dr("exemplarLivro"), dr("volumeLivro"))
-        End While
-        dbcon.Close()
+        preencher(ProcurarLivro.DataGridViewLivro, "cadastro_livro", "codLivro", "tituloLivro", "generoLivro", "autorLivro", "exemplarLivro", "volumeLivro")
     End Sub
 
     Public Sub atualizarUsuario()
-        Procurar_Usuarios.DataGridViewUsuarios.Rows.Clear()
+        preencher(Procurar_Usuarios.DataGridViewUsuarios, "cadastro_usuario", "nomeUsuario", "rgUsuario", "funcaoUsuario")
+    End Sub
+
+    'Cada coluna do grid recebe o campo de mesma posicao em colunas
+    Private Sub preencher(ByVal grid As DataGridView, ByVal tabela As String, ByVal ParamArray colunas As String())
+        grid.Rows.Clear()
         dbcon.Open()
-        dr = New OleDbCommand("select * from cadastro_usuario", dbcon).ExecuteReader()
+        dr = New OleDbCommand("select * from " & tabela, dbcon).ExecuteReader()
         While dr.Read()
-            Procurar_Usuarios.DataGridViewUsuarios.Rows.Add(dr("nomeUsuario"), dr("rgUsuario"), dr("funcaoUsuario"))
+            Dim valores(colunas.Length - 1) As Object
+            For i As Integer = 0 To colunas.Length - 1
+                valores(i) = dr(colunas(i))
+            Next
+            grid.Rows.Add(valores)
         End While
         dbcon.Close()
     End Sub
