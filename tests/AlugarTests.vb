@@ -39,4 +39,29 @@ Public Class AlugarTests
                End Sub)
     End Sub
 
+    <Fact>
+    Public Sub RgOuCodigoIncompletoNaoAchaOutro()
+        NaTela(Sub()
+                   Dim tela = Abrir("777", "")
+                   Leitor("Ana", 7770)
+                   Assert.Equal({"Livro não encontrado"}, Clicar(tela.btAlugar))
+                   Assert.Equal("Maria", tela.lblLeitorAluga.Text)
+                   tela.txtRGleitor.Text = ""
+                   tela.txtCodLivro.Text = "2"
+                   Assert.Equal({"Leitor não encontrado"}, Clicar(tela.btAlugar))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub LeituraQueFalhaFechaAConexao()
+        NaTela(Sub()
+                   Dim tela = Abrir("5", "2")
+                   Executar("insert into cadastro_leitor (rgLeitor) values (5)")
+                   Assert.Throws(Of InvalidCastException)(Sub() tela.btAlugar.PerformClick())
+                   tela.txtRGleitor.Text = "888"
+                   Assert.Empty(Clicar(tela.btAlugar))
+                   Assert.Equal("Joao", tela.lblLeitorAluga.Text)
+               End Sub)
+    End Sub
+
 End Class

@@ -29,66 +29,70 @@ Public Class Alugar
         rgLeitor = txtRGleitor.Text
         sqlLeitor = "select * from cadastro_leitor where rgLeitor like ?"
         cmdLeitor = New OleDbCommand(sqlLeitor, dbcon)
-        ' The "%" makes this a prefix match, so an empty box matches every reader; OleDb binds the
-        ' "?" by position, not by this name.
-        cmdLeitor.Parameters.AddWithValue("@rgLeitor", rgLeitor & "%")
+        ' Without a wildcard, like matches the whole RG only; OleDb binds the "?" by position, not by
+        ' this name.
+        cmdLeitor.Parameters.AddWithValue("@rgLeitor", rgLeitor)
         dbcon.Open()
+        Try
 
 
-        'Verificamos se exixte algum registra,
-        'caso verdadeiro foi encontrado
-        'caso falso não foi encontrado
-        dr = cmdLeitor.ExecuteReader
-        If dr.HasRows Then
+            'Verificamos se exixte algum registra,
+            'caso verdadeiro foi encontrado
+            'caso falso não foi encontrado
+            dr = cmdLeitor.ExecuteReader
+            If dr.HasRows Then
 
 
-            ' With several matches each row overwrites the label, so the last row read is the one
-            ' shown.
-            While dr.Read
+                While dr.Read
 
 
-                lblLeitorAluga.Text = dr("nomeLeitor")
+                    lblLeitorAluga.Text = dr("nomeLeitor")
 
 
-            End While
+                End While
 
 
-        Else
-            MessageBox.Show("Leitor não encontrado")
-        End If
-        dbcon.Close()
+            Else
+                MessageBox.Show("Leitor não encontrado")
+            End If
+        Finally
+            dbcon.Close()
+        End Try
 
 
         codLivro = txtCodLivro.Text
         sqlLivro = "select * from cadastro_livro where codLivro like ?"
         cmdLivro = New OleDbCommand(sqlLivro, dbcon)
-        ' Same prefix rule as the reader lookup: code "12" also matches "120".
-        cmdLivro.Parameters.AddWithValue("@codLivro", codLivro & "%")
+        ' Same whole-value rule as the reader lookup: code "12" does not match "120".
+        cmdLivro.Parameters.AddWithValue("@codLivro", codLivro)
         dbcon.Open()
+        Try
 
 
-        'Verificamos se exixte algum registra,
-        'caso verdadeiro foi encontrado
-        'caso falso não foi encontrado
-        dr = cmdLivro.ExecuteReader
-        If dr.HasRows Then
+            'Verificamos se exixte algum registra,
+            'caso verdadeiro foi encontrado
+            'caso falso não foi encontrado
+            dr = cmdLivro.ExecuteReader
+            If dr.HasRows Then
 
 
-            While dr.Read
+                While dr.Read
 
 
-                lblLivro.Text = dr("tituloLivro")
+                    lblLivro.Text = dr("tituloLivro")
 
 
-                lblExibirGenero.Text = dr("generoLivro")
-                lblExibirAutor.Text = dr("autorLivro")
-            End While
+                    lblExibirGenero.Text = dr("generoLivro")
+                    lblExibirAutor.Text = dr("autorLivro")
+                End While
 
 
-        Else
-            MessageBox.Show("Livro não encontrado")
-        End If
-        dbcon.Close()
+            Else
+                MessageBox.Show("Livro não encontrado")
+            End If
+        Finally
+            dbcon.Close()
+        End Try
 
 
         'Datas 
