@@ -35,11 +35,11 @@ Public Class CadastroLeitorTests
     End Sub
 
     <Fact>
-    Public Sub NumeroComLetrasNaoCadastraELimpaOsCampos()
+    Public Sub NumeroComLetrasNaoCadastraEMantemOsCampos()
         NaTela(Sub()
                    Dim tela = Preencher("dez")
                    Assert.StartsWith("Não foi possivel cadastra - lo: ", Clicar(tela.btCadastrar).Single())
-                   Assert.Equal("", Campos(tela))
+                   Assert.Equal("MariaRua AdezCentro50000Recife7775555Nada", Campos(tela))
                    Assert.Equal({"Joao"}, Executar("select nomeLeitor from cadastro_leitor"))
                End Sub)
     End Sub

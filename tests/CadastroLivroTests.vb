@@ -22,11 +22,11 @@ Public Class CadastroLivroTests
     End Sub
 
     <Fact>
-    Public Sub ExemplarComLetrasNaoCadastraELimpaOsCampos()
+    Public Sub ExemplarComLetrasNaoCadastraEMantemOsCampos()
         NaTela(Sub()
                    Dim tela = Preencher("dois")
                    Assert.StartsWith("Livro não cadastrado: ", Clicar(tela.btCadastrar).Single())
-                   Assert.Equal("", tela.txtTitulo.Text & tela.txtAutor.Text & tela.txtVolume.Text & tela.txtExemplar.Text)
+                   Assert.Equal("IracemaAlencar1dois", tela.txtTitulo.Text & tela.txtAutor.Text & tela.txtVolume.Text & tela.txtExemplar.Text)
                    Assert.Empty(Executar("select tituloLivro from cadastro_livro"))
                End Sub)
     End Sub

@@ -35,12 +35,11 @@ Public Class Cadastro_Leitor
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Não foi possivel cadastra - lo")
             ' Closing here lets a later click open the connection again, since Open on an already
-            ' open connection throws.
+            ' open connection throws. The fields keep what was typed, to be corrected.
             dbcon.Close()
+            Exit Sub
         End Try
 
-        ' Runs after both success and failure, so the fields below are also cleared when the
-        ' insert fails.
         Procurar_Leitor.DataGridViewLeitor.Rows.Clear() 'limpar grid
         atualizarLeitor()
 

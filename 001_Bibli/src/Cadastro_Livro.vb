@@ -8,8 +8,8 @@ Public Class Cadastro_Livro
     End Sub
 
     ''' <summary>
-    ''' Saves one book from the fields. The grid reset and field clearing below run whether or not
-    ''' the insert succeeded.
+    ''' Saves one book from the fields. The grid reset and field clearing below run only when the
+    ''' insert succeeded.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btCadastrar.Click
 
@@ -36,6 +36,7 @@ Public Class Cadastro_Livro
         Catch erro As Exception
             MessageBox.Show(erro.Message, "Livro não cadastrado")
             dbcon.Close()
+            Exit Sub
         End Try
         'Limpando datarid de quando clicar em Livros apareca somente atualizado
         ProcurarLivro.DataGridViewLivro.Rows.Clear()
