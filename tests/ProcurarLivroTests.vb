@@ -42,13 +42,13 @@ Public Class ProcurarLivroTests
     End Sub
 
     <Fact>
-    Public Sub ApagarRemoveOLivroDoCodigo()
+    Public Sub ApagarRemoveOLivroSelecionado()
         NaTela(Sub()
                    Dim tela = Abrir()
-                   Digitar(tela.txtProcurarLivro, "1")
+                   Digitar(tela.txtProcurarLivro, "Dom")
                    Assert.Equal({"Exclusão ok"}, Clicar(tela.btnDelete))
-                   Assert.Equal({"2|Dom Casmurro|Drama|Machado|4|3"}, Linhas(tela.DataGridViewLivro))
-                   Assert.Equal({"Dom Casmurro"}, Executar("select tituloLivro from cadastro_livro"))
+                   Assert.Equal({"1|Iracema|Romance|Alencar|2|1"}, Linhas(tela.DataGridViewLivro))
+                   Assert.Equal({"Iracema"}, Executar("select tituloLivro from cadastro_livro"))
                End Sub)
     End Sub
 

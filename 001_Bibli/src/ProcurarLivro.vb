@@ -69,8 +69,9 @@ Public Class ProcurarLivro
         Try
             selesaoLivro = "delete from cadastro_Livro where codLivro=?"
             Dim BandoDados As New OleDbCommand(selesaoLivro, dbcon)
-            ' OLE DB binds parameters by the position of each ?, not by this name.
-            BandoDados.Parameters.AddWithValue("codLivro", txtProcurarLivro.Text)
+            ' Deletes the book of the selected row, whose first cell holds its code; the box holds a
+            ' title. OLE DB binds parameters by the position of each ?, not by this name.
+            BandoDados.Parameters.AddWithValue("codLivro", DataGridViewLivro.CurrentRow.Cells(0).Value)
             dbcon.Open()
 
             BandoDados.ExecuteNonQuery()
