@@ -28,9 +28,9 @@ Partial Class Procurar_Leitor
         Me.colEndereco = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.colTelefone = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.txtProcurarLeitor = New System.Windows.Forms.TextBox()
-        Me.btProximo = New System.Windows.Forms.Button()
-        Me.btAnterior = New System.Windows.Forms.Button()
         Me.btPrimeiro = New System.Windows.Forms.Button()
+        Me.btAnterior = New System.Windows.Forms.Button()
+        Me.btProximo = New System.Windows.Forms.Button()
         Me.btUltimo = New System.Windows.Forms.Button()
         Me.btApagar = New System.Windows.Forms.Button()
         Me.Label1 = New System.Windows.Forms.Label()
@@ -83,14 +83,14 @@ Partial Class Procurar_Leitor
         Me.txtProcurarLeitor.Size = New System.Drawing.Size(320, 20)
         Me.txtProcurarLeitor.TabIndex = 2
         '
-        'btProximo
+        'btPrimeiro
         '
-        Me.btProximo.Location = New System.Drawing.Point(87, 265)
-        Me.btProximo.Name = "btProximo"
-        Me.btProximo.Size = New System.Drawing.Size(75, 23)
-        Me.btProximo.TabIndex = 3
-        Me.btProximo.Text = "Primeiro"
-        Me.btProximo.UseVisualStyleBackColor = True
+        Me.btPrimeiro.Location = New System.Drawing.Point(87, 265)
+        Me.btPrimeiro.Name = "btPrimeiro"
+        Me.btPrimeiro.Size = New System.Drawing.Size(75, 23)
+        Me.btPrimeiro.TabIndex = 3
+        Me.btPrimeiro.Text = "Primeiro"
+        Me.btPrimeiro.UseVisualStyleBackColor = True
         '
         'btAnterior
         '
@@ -101,14 +101,14 @@ Partial Class Procurar_Leitor
         Me.btAnterior.Text = "Anterior"
         Me.btAnterior.UseVisualStyleBackColor = True
         '
-        'btPrimeiro
+        'btProximo
         '
-        Me.btPrimeiro.Location = New System.Drawing.Point(185, 265)
-        Me.btPrimeiro.Name = "btPrimeiro"
-        Me.btPrimeiro.Size = New System.Drawing.Size(75, 23)
-        Me.btPrimeiro.TabIndex = 5
-        Me.btPrimeiro.Text = "Próximo"
-        Me.btPrimeiro.UseVisualStyleBackColor = True
+        Me.btProximo.Location = New System.Drawing.Point(185, 265)
+        Me.btProximo.Name = "btProximo"
+        Me.btProximo.Size = New System.Drawing.Size(75, 23)
+        Me.btProximo.TabIndex = 5
+        Me.btProximo.Text = "Próximo"
+        Me.btProximo.UseVisualStyleBackColor = True
         '
         'btUltimo
         '
@@ -146,9 +146,9 @@ Partial Class Procurar_Leitor
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.btApagar)
         Me.Controls.Add(Me.btUltimo)
-        Me.Controls.Add(Me.btPrimeiro)
-        Me.Controls.Add(Me.btAnterior)
         Me.Controls.Add(Me.btProximo)
+        Me.Controls.Add(Me.btAnterior)
+        Me.Controls.Add(Me.btPrimeiro)
         Me.Controls.Add(Me.txtProcurarLeitor)
         Me.Controls.Add(Me.DataGridViewLeitor)
         Me.Name = "Procurar_Leitor"
@@ -165,9 +165,9 @@ Partial Class Procurar_Leitor
     Friend WithEvents colEndereco As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents colTelefone As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents txtProcurarLeitor As System.Windows.Forms.TextBox
-    Friend WithEvents btProximo As System.Windows.Forms.Button
-    Friend WithEvents btAnterior As System.Windows.Forms.Button
     Friend WithEvents btPrimeiro As System.Windows.Forms.Button
+    Friend WithEvents btAnterior As System.Windows.Forms.Button
+    Friend WithEvents btProximo As System.Windows.Forms.Button
     Friend WithEvents btUltimo As System.Windows.Forms.Button
     Friend WithEvents btApagar As System.Windows.Forms.Button
     Friend WithEvents Label1 As System.Windows.Forms.Label

@@ -11,7 +11,7 @@ Public Class Procurar_Leitor
     ''' Runs on every keystroke. Empty text becomes the pattern "%", which matches every name, and
     ''' "Ma" matches any name starting with "Ma".
     ''' </summary>
-    Private Sub btProcurar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtProcurarLeitor.TextChanged
+    Private Sub txtProcurarLeitor_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtProcurarLeitor.TextChanged
         Me.txtProcurarLeitor.Focus()
         Dim sql As String
         Dim procuraLeitor As String
@@ -37,13 +37,13 @@ Public Class Procurar_Leitor
         dbcon.Close()
     End Sub
 
-    Private Sub btProximo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btProximo.Click
+    Private Sub btPrimeiro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btPrimeiro.Click
         ' Jumps to row 0. Needs at least one row, because CurrentRow is Nothing on an empty grid.
         Me.DataGridViewLeitor.CurrentRow.Selected = False
         Me.DataGridViewLeitor.CurrentCell = Me.DataGridViewLeitor.Rows(0).Cells(0)
     End Sub
 
-    Private Sub btPrimeiro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btPrimeiro.Click
+    Private Sub btProximo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btProximo.Click
         Me.DataGridViewLeitor.CurrentRow.Selected = False
         totalLeitores = DataGridViewLeitor.RowCount
         indiceAtual = DataGridViewLeitor.CurrentRow.Index
