@@ -5,12 +5,12 @@ Public Class Alugar
 
     End Sub
 
-    Private Sub btOKCodLivro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btLeitor.Click
+    Private Sub btLeitor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btLeitor.Click
         Procurar_Leitor.Show()
 
     End Sub
 
-    Private Sub btOkRG_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btLivro.Click
+    Private Sub btLivro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btLivro.Click
         ProcurarLivro.Show()
     End Sub
 

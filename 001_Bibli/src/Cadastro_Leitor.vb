@@ -1,7 +1,7 @@
 Imports System.Data.OleDb
 Public Class Cadastro_Leitor
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btCadastrar.Click
+    Private Sub btCadastrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btCadastrar.Click
 
         selesaoLeitor = "insert into cadastro_Leitor (nomeLeitor, " & _
                                "enderecoLeitor, numeroLeitor, BairroLeitor, cepLeitor, cidadeLeitor, " & _
@@ -59,7 +59,7 @@ Public Class Cadastro_Leitor
 
     End Sub
 
-    Private Sub btProximo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btLeitores.Click
+    Private Sub btLeitores_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btLeitores.Click
         Procurar_Leitor.Show()
     End Sub
 

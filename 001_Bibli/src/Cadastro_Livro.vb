@@ -11,7 +11,7 @@ Public Class Cadastro_Livro
     ''' Saves one book from the fields. The grid reset and field clearing below run only when the
     ''' insert succeeded.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btCadastrar.Click
+    Private Sub btCadastrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btCadastrar.Click
 
         Dim comandoLivro As OleDbCommand
 

@@ -1,7 +1,7 @@
 Imports System.Data.OleDb
 Public Class Cadastro_Usuario
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btCadastrar.Click
+    Private Sub btCadastrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btCadastrar.Click
         selesaoUsuario = "insert into cadastro_usuario (nomeUsuario, funcaoUsuario, loginUsuario, senhaUsuario, rgUsuario) values(@nomeUsuario, @funcaoUsuario, @loginUsuario, @senhaUsuario, @rgUsuario)"
         Dim cadastroUsuario As New OleDbCommand(selesaoUsuario, dbcon)
         With cadastroUsuario

@@ -4,19 +4,19 @@ Public Class ProcurarLivro
     Dim i As Integer
    
 
-    Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridViewLivro.CellContentClick
+    Private Sub DataGridViewLivro_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridViewLivro.CellContentClick
 
 
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrimeiro.Click
+    Private Sub btnPrimeiro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrimeiro.Click
         'Método que desloca o cursor para a primeira linha
 
         DataGridViewLivro.CurrentRow.Selected = False
         DataGridViewLivro.CurrentCell = DataGridViewLivro.Rows(0).Cells(0)
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUltimo.Click
+    Private Sub btnUltimo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUltimo.Click
 
         'Método que desloca o cursor para a última linha
         DataGridViewLivro.CurrentRow.Selected = False

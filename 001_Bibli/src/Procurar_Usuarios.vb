@@ -8,7 +8,7 @@ Public Class Procurar_Usuarios
 
     End Sub
 
-    Private Sub Usuarios_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Procurar_Usuarios_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         atualizarUsuario()
 
