@@ -16,16 +16,16 @@ Public Class Cadastro_Leitor
 
         ' OleDb binds parameters by position, not by name, so these ten calls must stay in the
         ' same order as the values list in the insert above.
-        insertCom.Parameters.AddWithValue("@nomeCliente", txtNome.Text)
-        insertCom.Parameters.AddWithValue("@enderecoCliente", txtEnd.Text)
-        insertCom.Parameters.AddWithValue("@numeroCliente", txtNumero.Text)
-        insertCom.Parameters.AddWithValue("@bairroCliente", txtBairro.Text)
-        insertCom.Parameters.AddWithValue("@cepCliente", txtCEP.Text)
-        insertCom.Parameters.AddWithValue("@cidadeCliente", txtCidade.Text)
-        insertCom.Parameters.AddWithValue("@estadoCliente", ComboEstado.Text)
-        insertCom.Parameters.AddWithValue("@rgCliente", txtRG.Text)
-        insertCom.Parameters.AddWithValue("@telefoneCliente", txtTelefone.Text)
-        insertCom.Parameters.AddWithValue("@obsCliente", RichTextBoxObservasao.Text)
+        insertCom.Parameters.AddWithValue("@nomeLeitor", txtNome.Text)
+        insertCom.Parameters.AddWithValue("@enderecoLeitor", txtEnd.Text)
+        insertCom.Parameters.AddWithValue("@numeroLeitor", txtNumero.Text)
+        insertCom.Parameters.AddWithValue("@BairroLeitor", txtBairro.Text)
+        insertCom.Parameters.AddWithValue("@cepLeitor", txtCEP.Text)
+        insertCom.Parameters.AddWithValue("@cidadeLeitor", txtCidade.Text)
+        insertCom.Parameters.AddWithValue("@estadoLeitor", ComboEstado.Text)
+        insertCom.Parameters.AddWithValue("@rgLeitor", txtRG.Text)
+        insertCom.Parameters.AddWithValue("@telefoneLeitor", txtTelefone.Text)
+        insertCom.Parameters.AddWithValue("@obsLeitor", RichTextBoxObservasao.Text)
 
         Try
             dbcon.Open()

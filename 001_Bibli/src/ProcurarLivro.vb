@@ -68,21 +68,21 @@ Public Class ProcurarLivro
 
         Try
             selesaoLivro = "delete from cadastro_Livro where codLivro=?"
-            Dim BandoDados As New OleDbCommand(selesaoLivro, dbcon)
+            Dim comando As New OleDbCommand(selesaoLivro, dbcon)
             ' Deletes the book of the selected row, whose first cell holds its code; the box holds a
             ' title. OLE DB binds parameters by the position of each ?, not by this name.
-            BandoDados.Parameters.AddWithValue("codLivro", DataGridViewLivro.CurrentRow.Cells(0).Value)
+            comando.Parameters.AddWithValue("codLivro", DataGridViewLivro.CurrentRow.Cells(0).Value)
             dbcon.Open()
 
-            BandoDados.ExecuteNonQuery()
+            comando.ExecuteNonQuery()
             dbcon.Close()
             MessageBox.Show("Exclusão ok")
             DataGridViewLivro.Rows.Clear()
             atualizarLivro()
 
-        Catch eXC As Exception
+        Catch ex As Exception
 
-            MessageBox.Show(eXC.Message, "erro na exclusão")
+            MessageBox.Show(ex.Message, "erro na exclusão")
 
             dbcon.Close()
 
@@ -101,12 +101,12 @@ Public Class ProcurarLivro
         txtProcurarLivro.Focus()
 
         Dim cmd As OleDbCommand
-        Dim findLeitor As String = txtProcurarLivro.Text
+        Dim procuraLivro As String = txtProcurarLivro.Text
         Dim busca As String = "select * from cadastro_livro where tituloLivro like ?"
         cmd = New OleDbCommand(busca, dbcon)
         ' The trailing % makes this a prefix match: typing "Dom" lists titles starting with "Dom",
         ' and empty text lists every title.
-        cmd.Parameters.AddWithValue("tituloLivro", findLeitor & "%")
+        cmd.Parameters.AddWithValue("tituloLivro", procuraLivro & "%")
         dbcon.Open()
         dr = cmd.ExecuteReader()
 
